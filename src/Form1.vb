@@ -6,7 +6,7 @@ Public Class Form1
         Dim sw As New Stopwatch
         ' The timing covers the whole Ping call, including any host name lookup.
         sw.Start()
-        My.Computer.Network.Ping(server)
+        If Not My.Computer.Network.Ping(server) Then Throw New PingException("No reply from " + server)
         sw.Stop()
         ' TimeSpan text looks like 00:00:00.0123456, meaning about 12 milliseconds.
         Return sw.Elapsed.ToString
